@@ -8,7 +8,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub calculate_Click(sender As Object, e As EventArgs) Handles calculate.Click
+    Private Sub calculate_Click(sender As Object, e As EventArgs) Handles calculate.Click, CalculateToolStripMenuItem.Click
         ' The list is cleared on every run, so a run that fails the input check leaves it empty.
         all_results.Items.Clear()
 
@@ -76,7 +76,7 @@ Partial Public Class Form1
                         resultStr = resultStr_MoD
                         resultStr(1) = "Leshy"
                     End If
-                    resultStr_MoD = loopClasses(Ogre, "0gre")
+                    resultStr_MoD = loopClasses(Ogre, "Ogre")
                     If CInt(resultStr_MoD(0)) < CInt(resultStr(0)) Then
                         resultStr = resultStr_MoD
                         resultStr(1) = "Ogre"

@@ -12,7 +12,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub MaxMods_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMods.Click
+    Private Sub MaxMods_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMods.Click, MaxModsToolStripMenuItem.Click
         Dim msg As String = "Some common used mods will now be entered for all stats." + Environment.NewLine + "Please note that rare items and not much used items aren't counted." + Environment.NewLine + "e.g. Chalite Pants, Praxic Legate Helm, Spear of Destruction,... add str, but they aren't counted." + Environment.NewLine + "        DL Cloak, Earrings of Strength, CP, DBP,... are counted"
         MsgBox(msg, MsgBoxStyle.OkOnly, "Max mods info")
         ' Fixed typical totals overwrite whatever was typed. The message above is modal, so it is
