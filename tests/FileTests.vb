@@ -1,0 +1,43 @@
+Public Class FileTests
+    Inherits PlannerTest
+
+    Private Function Boxes(window As Form) As Dictionary(Of String, String)
+        Return window.Controls.Cast(Of Control)().SelectMany(Function(group) group.Controls.Cast(Of Control)()).
+            Where(Function(c) (TypeOf c Is TextBox OrElse TypeOf c Is ComboBox) AndAlso c.Name <> "all_results").
+            ToDictionary(Function(c) c.Name, Function(c) c.Text)
+    End Function
+
+    <Fact>
+    Public Sub SaveThenOpenGivesBackEveryBoxAndTheCalculation()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Enter("select_race", "Elf", "select_profession", "Archer", "select_lvl", "20", "Sword_lvl", "30", "sword_mod", "5",
+              "Strength_lvl", "60", "Strength_init", "10", "spell_cost_input", "40", "spellschool_input", "Sorcery")
+        Answering("Save", Sub() Menu("SaveToolStripMenuItem").PerformClick(), path)
+        Assert.Equal(107, File.ReadAllLines(path).Length)
+        Dim saved As Dictionary(Of String, String) = Boxes(Main)
+
+        Main.Close()
+        Dim cleared As Form = StartMainForm()
+        Assert.NotSame(Main, cleared)
+        Answering("Open", Sub() Menu("OpenToolStripMenuItem", cleared).PerformClick(), path)
+        Assert.Equal(saved, Boxes(cleared))
+        Assert.Equal({"Elf", "Archer"}, {Ctl("r_Race", cleared).Text, Ctl("r_Profession", cleared).Text})
+    End Sub
+
+    <Fact>
+    Public Sub OpenOfAFileItCannotUseSaysItIsCorrupt()
+        Dim path As String = IO.Path.GetTempFileName()
+        File.WriteAllLines(path, {"Elf", "Archer", "-1"}.Concat(Enumerable.Repeat("0", 104)))
+        Dim title As String = Nothing
+        Answering("Open", Sub() title = Answering("OK", Sub() Menu("OpenToolStripMenuItem").PerformClick()), path)
+        Assert.Equal("Error", title)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksAndClosesOnYesOnly()
+        Assert.Equal("Exit?", Answering("No", Sub() Menu("ExitToolStripMenuItem").PerformClick()))
+        Assert.True(Main.Visible)
+        Answering("Yes", Sub() Menu("ExitToolStripMenuItem").PerformClick())
+        Assert.True(Main.IsDisposed)
+    End Sub
+End Class

@@ -1,0 +1,15 @@
+Public Class HelpTests
+    Inherits PlannerTest
+
+    <Fact>
+    Public Sub HelpOpensItsWindowThatExplainsEachFieldAndCloses()
+        Click("help")
+        Dim help As Form = Application.OpenForms.OfType(Of Charbuilder.Form2)().Single()
+        Assert.Contains("Click on any field below", Ctl("Label7", help).Text)
+        Assert.NotNull(Answering("OK", Sub() Click("calculate", help)))
+        Click("Button1", help)
+        Assert.True(help.IsDisposed)
+        Menu("HelpToolStripMenuItem").PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of Charbuilder.Form2)().Single().Visible)
+    End Sub
+End Class
