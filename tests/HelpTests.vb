@@ -9,7 +9,10 @@ Public Class HelpTests
         Assert.NotNull(Answering("OK", Sub() Click("calculate", help)))
         Click("Button1", help)
         Assert.True(help.IsDisposed)
-        Menu("HelpToolStripMenuItem").PerformClick()
+        ' F1 as the keyboard hands it to the focused control.
+        Dim focused As Control = Ctl("calculate")
+        focused.Focus()
+        focused.PreProcessMessage(Message.Create(focused.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero))
         Assert.True(Application.OpenForms.OfType(Of Charbuilder.Form2)().Single().Visible)
     End Sub
 End Class
