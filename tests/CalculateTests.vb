@@ -42,6 +42,10 @@ Public Class CalculateTests
         Assert.Equal({"Orc", "Armsman", "121"}, Results().Take(3))
         Assert.Contains("000150: Ogre - Adventurer", builds)
         Assert.DoesNotContain(builds, Function(b) b.Contains("0gre"))
+        Enter("select_profession", "Warrior")
+        Click("calculate")
+        Assert.Equal(7, DirectCast(Ctl("all_results"), ComboBox).Items.Count)
+        Assert.Equal({"Orc", "Warrior", "121"}, Results().Take(3))
     End Sub
 
     <Fact>

@@ -34,6 +34,12 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveRefusesTextThatIsNotANumber()
+        Enter("select_lvl", "ten")
+        Assert.Equal("Error", Answering("OK", Sub() Menu("SaveToolStripMenuItem").PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub ExitAsksAndClosesOnYesOnly()
         Assert.Equal("Exit?", Answering("No", Sub() Menu("ExitToolStripMenuItem").PerformClick()))
         Assert.True(Main.Visible)

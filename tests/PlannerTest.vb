@@ -60,13 +60,19 @@ Public MustInherit Class PlannerTest
     ''' </summary>
     Protected Function Answering(answer As String, action As Action, Optional typed As String = "") As String
         Dim title As String = Nothing
+        Dim waited As Integer = 0
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog As Form = Form.ActiveForm
                 If dialog Is Nothing OrElse Not dialog.Modal OrElse String.IsNullOrEmpty(dialog.Text) Then Return
                 Dim button As Button = FindButton(dialog, answer)
-                If button Is Nothing Then Return
+                If button Is Nothing Then
+                    ' A dialog without that button is left to another answer, or closed after 10 s.
+                    waited += 1
+                    If waited = 100 Then dialog.Close()
+                    Return
+                End If
                 timer.Stop()
                 title = dialog.Text
                 If typed <> "" Then SendKeys.SendWait(typed)
