@@ -22,6 +22,7 @@ Public Class FileTests
         Answering("Open", Sub() Menu("OpenToolStripMenuItem", cleared).PerformClick(), path)
         Assert.Equal(saved, Boxes(cleared))
         Assert.Equal({"Elf", "Archer"}, {Ctl("r_Race", cleared).Text, Ctl("r_Profession", cleared).Text})
+        File.Delete(path)
     End Sub
 
     <Fact>
@@ -31,6 +32,7 @@ Public Class FileTests
         Dim title As String = Nothing
         Answering("Open", Sub() title = Answering("OK", Sub() Menu("OpenToolStripMenuItem").PerformClick()), path)
         Assert.Equal("Error", title)
+        File.Delete(path)
     End Sub
 
     <Fact>

@@ -55,8 +55,8 @@ Public MustInherit Class PlannerTest
 
     ''' <summary>
     ''' Runs action while a timer answers the first modal dialog that it opens with a button named
-    ''' answer: typed is typed into it, then that button is clicked. Returns the dialog's title, or Nothing when no
-    ''' dialog opened.
+    ''' answer: typed is typed into it, then that button is clicked. Returns the dialog's title, or
+    ''' Nothing when no dialog opened.
     ''' </summary>
     Protected Function Answering(answer As String, action As Action, Optional typed As String = "") As String
         Dim title As String = Nothing
