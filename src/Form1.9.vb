@@ -219,7 +219,7 @@ Partial Public Class Form1
     Private Sub Calculate_chance_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calculate_chance.Click
         ' The implicit text-to-number conversions below throw on text that is not a number, so
         ' they run only after CheckInput returns True.
-        If (CheckInput() And Not spell_cost_input.Text Is "0") Then
+        If (CheckInput() And spell_cost_input.Text <> "0") Then
             Dim armor_enc As Integer
             Dim r_enc_value As Integer
             Dim dex As Integer

@@ -42,9 +42,25 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveThatCannotWriteItsFileSaysSo()
+        ' A folder that is not there, as a read-only folder or a full disk would, makes the write fail.
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString(), "build.txt")
+        Dim title As String = Nothing
+        Answering("Save", Sub() title = Answering("OK", Sub() Menu("SaveToolStripMenuItem").PerformClick()), path)
+        Assert.Equal("Error", title)
+    End Sub
+
+    <Fact>
     Public Sub ExitAsksAndClosesOnYesOnly()
         Assert.Equal("Exit?", Answering("No", Sub() Menu("ExitToolStripMenuItem").PerformClick()))
         Assert.True(Main.Visible)
+        ' Ctrl+X as the keyboard hands it to a box is left to the box, to cut; Exit's shortcut is Ctrl+Q.
+        Dim box As Control = Ctl("select_lvl")
+        Dim processCmdKey As MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim press As Action(Of Keys) =
+            Sub(key) processCmdKey.Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(key), IntPtr.Zero), Keys.Control Or key})
+        Assert.Null(Answering("No", Sub() press(Keys.X)))
+        Assert.Equal("Exit?", Answering("No", Sub() press(Keys.Q)))
         Answering("Yes", Sub() Menu("ExitToolStripMenuItem").PerformClick())
         Assert.True(Main.IsDisposed)
     End Sub
