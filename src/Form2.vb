@@ -9,14 +9,13 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' This runs on Click, not on a text change, despite its name. The message appears each time
-    ''' the user clicks into the box, before any typing.
+    ''' The message appears each time the user clicks into the box, before any typing.
     ''' </summary>
-    Private Sub Strength_lvl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_lvl.Click
+    Private Sub Strength_lvl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_lvl.Click
         MsgBox("Enter the stat lvl you want in this box." & Environment.NewLine & "Note that you have to enter the total stat lvl and not what you want to add." & Environment.NewLine & "e.g. You want a human adventurer with 100 strength, so you enter 100 here and not 60 like you would do in other charbuilders.")
     End Sub
 
-    Private Sub axe_lvl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Axe_lvl.Click
+    Private Sub Axe_lvl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Axe_lvl.Click
         MsgBox("Enter the skill lvl you want in this box.")
     End Sub
 
@@ -24,11 +23,11 @@ Public Class Form2
     ''' One handler serves both mod boxes, so any change to this wording applies to the stat field
     ''' and the skill field alike.
     ''' </summary>
-    Private Sub Strength_mod_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_mod.Click, axe_mod.Click
+    Private Sub Strength_mod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_mod.Click, axe_mod.Click
         MsgBox("Enter the mods you will recieve from the items you will wear in this box.")
     End Sub
 
-    Private Sub Strength_init_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_init.Click
+    Private Sub Strength_init_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Strength_init.Click
         ' The 40 points and the 40-for-+30 example are plain text here; nothing in this form
         ' computes them.
         MsgBox("Enter the initial stat points you will put in the stat in this box. (you have a total of 40 points to spend)" & Environment.NewLine & "Note that if you want +30 of a stat you have to spend 40 points for this, so you also have to enter 40 in this box.")
@@ -38,15 +37,15 @@ Public Class Form2
         MsgBox("If a race and/or profession is selected, the %m will be displayed here.")
     End Sub
 
-    Private Sub select_race_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_race.Click
+    Private Sub select_race_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_race.Click
         MsgBox("If you want a specific race, enter it in this box. If this is left empty, the program will calculate what the best race is for you.")
     End Sub
 
-    Private Sub select_profession_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_profession.Click
+    Private Sub select_profession_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_profession.Click
         MsgBox("If you want a specific profession, enter it in this box. If this is left empty, the program will calculate what the best profession is for you.")
     End Sub
 
-    Private Sub select_lvl_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_lvl.Click
+    Private Sub select_lvl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles select_lvl.Click
         MsgBox("Enter the lvl of your character in this box.")
     End Sub
 
@@ -54,7 +53,7 @@ Public Class Form2
     ''' Clicking a CheckBox also toggles its check, so each click flips the box as well as showing
     ''' this message.
     ''' </summary>
-    Private Sub calc_initialStats_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calc_initialStats.Click
+    Private Sub calc_initialStats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calc_initialStats.Click
         Dim s As String
         ' The build count and run times in this text are fixed wording, not measured at run time.
         s = "Checking this option will make the script calculate how much" & Environment.NewLine & "of the initial statpoints you should put in every stat." & Environment.NewLine & "This will require the script to calculate around 750 million builds." & Environment.NewLine & "If you don't select a race and profession," & Environment.NewLine & "this means the script will have to calculate for almost 2 full hours." & Environment.NewLine & "You can decrease this time by selecting a specific race and profession." & Environment.NewLine & "When both are selected, the script will calculate about 30 seconds."
@@ -79,7 +78,7 @@ Public Class Form2
     ''' Shared by the four modded-stat labels, so the text must stay general about which stat it
     ''' describes.
     ''' </summary>
-    Private Sub Label107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_str.Click, lbl_con.Click, lbl_dex.Click, lbl_int.Click
+    Private Sub lbl_stat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_str.Click, lbl_con.Click, lbl_dex.Click, lbl_int.Click
         MsgBox("The program calculates how much of this stat you have from your lvl and adds the lvls you get from item modifiers." & Environment.NewLine & "Then the program calculates how much mods you will get from spells and adds that too." & Environment.NewLine & "The sum of all these things will be displayed.")
     End Sub
 
@@ -94,15 +93,15 @@ Public Class Form2
         MsgBox("The program calculates your healthpoints, bloodpoints, manapoints and essencepoints, based on your modded stats.")
     End Sub
 
-    Private Sub armor_enc_input_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles armor_enc_input.Click
+    Private Sub armor_enc_input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles armor_enc_input.Click
         MsgBox("Enter the armor encumbrance of your armor in this box." & Environment.NewLine & "You can find a list of some armors on http://roe.planner.example/armor.php")
     End Sub
 
-    Private Sub spell_cost_input_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spell_cost_input.Click
+    Private Sub spell_cost_input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spell_cost_input.Click
         MsgBox("Enter how much MP the spell you want to cast costs.")
     End Sub
 
-    Private Sub spellschool_input_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spellschool_input.Click
+    Private Sub spellschool_input_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles spellschool_input.Click
         MsgBox("Select a spellschool")
     End Sub
 
@@ -114,14 +113,14 @@ Public Class Form2
         MsgBox("Click this button to make the program calculate the chance you have to cast the spell.")
     End Sub
 
-    Private Sub all_results_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles all_results.Click
+    Private Sub all_results_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles all_results.Click
         MsgBox("After you clicked on the calculate button, this box will show hom much every possibility costs." & Environment.NewLine & "The format it uses is: total cost - race - profession")
     End Sub
 
     ''' <summary>
     ''' As with the initial-stats option, the click that shows this message also toggles the box.
     ''' </summary>
-    Private Sub CB_xls_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_xls.Click
+    Private Sub CB_xls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_xls.Click
         MsgBox("By default, the program uses a formula that is fast to calculate, but not 100% accurate." & Environment.NewLine & "By selecting this option, the program will give a more accurate result, but will have to calculate a little longer.")
     End Sub
 
