@@ -66,7 +66,7 @@ Partial Public Class Form1
     ''' empty boxes still get "0". Only controls nested one level inside the form are checked.
     ''' </summary>
     Private Function CheckInput() As Boolean
-        Dim Error_fnd As Boolean = True
+        Dim allNumbers As Boolean = True
         For Each Ctrls In Form.ActiveForm.Controls
             For Each txt In Ctrls.Controls
                 ' TextBox.ToString begins with the full type name, so a match is above index zero.
@@ -77,15 +77,15 @@ Partial Public Class Form1
                         Try
                             Convert.ToInt32(txt.text)
                         Catch e As FormatException
-                            Error_fnd = False
+                            allNumbers = False
                         Catch e As OverflowException
-                            Error_fnd = False
+                            allNumbers = False
                         End Try
                     End If
                 End If
             Next
         Next
-        Return Error_fnd
+        Return allNumbers
     End Function
 #End Region
 End Class

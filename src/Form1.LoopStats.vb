@@ -2,8 +2,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Function loopStats(race() As Integer, profession() As Integer) As String()
-        ' ten holds 40, the total starting points that every split shares out.
-        Const ten As Integer = 40
+        ' The total starting points that every split shares out.
+        Const startPoints As Integer = 40
         Dim Con_Stat As Integer
         Dim Dex_Stat As Integer
         Dim Int_Stat As Integer
@@ -23,15 +23,15 @@ Partial Public Class Form1
             ' Loop through stats
             goal(0) = 999999
             Dim Compare As String() = New String(7) {}
-            Str_Stat = ten
+            Str_Stat = startPoints
             Do While Str_Stat >= 0
-                Int_Stat = ten - Str_Stat
+                Int_Stat = startPoints - Str_Stat
                 Do While Int_Stat >= 0
-                    Dex_Stat = ten - Str_Stat - Int_Stat
+                    Dex_Stat = startPoints - Str_Stat - Int_Stat
                     Do While Dex_Stat >= 0
                         ' Con takes the remainder, so the four stats always sum to 40, e.g. Str
                         ' 30, Int 5, Dex 3 gives Con 2.
-                        Con_Stat = ten - Str_Stat - Int_Stat - Dex_Stat
+                        Con_Stat = startPoints - Str_Stat - Int_Stat - Dex_Stat
                         Compare = calculateBuild(race, profession, Str_Stat, Int_Stat, Dex_Stat, Con_Stat)
                         ' Strict less-than keeps the first build found on ties.
                         If CInt(Compare(0)) < CInt(goal(0)) Then

@@ -226,17 +226,15 @@ Partial Public Class Form1
             Dim spell_cost As Integer
             Dim possible_Spellschool_lvl As Integer = 0
             Dim Spellcraft As Integer
-            Dim SpellSchool As Integer
-            Dim _percentChance As Double
+            Dim intelligence As Integer
+            Dim _armorPenalty As Double
             Dim _percentChance_int As Integer
 
             armor_enc = armor_enc_input.Text
             r_enc_value = r_enc.Text
             dex = r_Dexterity.Text
             spell_cost = spell_cost_input.Text
-            ' SpellSchool here takes the value shown in r_Intelligence, not a school level. The
-            ' school level is kept in possible_Spellschool_lvl.
-            SpellSchool = r_Intelligence.Text
+            intelligence = r_Intelligence.Text
             Spellcraft = CInt(Spellcraft_lvl.Text) + spellcraft_mod.Text
 
             Select Case (spellschool_input.Text)
@@ -269,19 +267,19 @@ Partial Public Class Form1
             If (possible_Spellschool_lvl = 0) Then
                 possible_Spellschool_lvl = 1
             End If
-            ' This is the armour penalty in percent: encumbrance as a share of r_enc, less 50,
+            ' The armour penalty in percent: encumbrance as a share of r_enc, less 50,
             ' less dex/40. For example, 60 of 100 with 400 dex gives 60 - 50 - 10 = 0.
-            _percentChance = ((100 * armor_enc) / r_enc_value) - 50 - (dex / 40)
+            _armorPenalty = ((100 * armor_enc) / r_enc_value) - 50 - (dex / 40)
 
             ' Negative values, and NaN from 0/0, become 0. The cap below turns the infinity from a
             ' zero r_enc with positive encumbrance into 100.
-            If (_percentChance >= 0) Then
+            If (_armorPenalty >= 0) Then
                 'do nothing
             Else
-                _percentChance = 0
+                _armorPenalty = 0
             End If
-            If (_percentChance > 100) Then
-                _percentChance = 100
+            If (_armorPenalty > 100) Then
+                _armorPenalty = 100
             End If
 
             ' With a cost of 0 or below, the chance is left at 0.
@@ -290,7 +288,7 @@ Partial Public Class Form1
                 ' the armour penalty. For example, school 200, int 150, spellcraft 100 and cost 50
                 ' give 100 * log10(33.3)/2 = 76, so with no penalty the chance is 76. Assigning to
                 ' Integer rounds the result.
-                _percentChance_int = 100 * Math.Log10((3 * possible_Spellschool_lvl + 2 * SpellSchool + Spellcraft) / (10 * 3)) / Math.Log10((2 * spell_cost)) - _percentChance
+                _percentChance_int = 100 * Math.Log10((3 * possible_Spellschool_lvl + 2 * intelligence + Spellcraft) / (10 * 3)) / Math.Log10((2 * spell_cost)) - _armorPenalty
             End If
             If (_percentChance_int > 100) Then
                 _percentChance_int = 100
