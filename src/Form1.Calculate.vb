@@ -111,7 +111,6 @@ Partial Public Class Form1
                 r_dpleft.ForeColor = Color.Red
             End If
 
-            int_lvl = CInt(select_lvl.Text)
             ' The four entered stats share a budget of 40. For example, entries of 10, 10, 10 and
             ' 15 leave -5, which is shown in red.
             Dim statpoints As Integer = 40

@@ -10,10 +10,7 @@ Partial Public Class Form1
   Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
     OpenFD.Title = "Open a saved build"
     OpenFD.Filter = "All Files(*.*)|*.*|Text Files(*.txt)|*.txt"
-    Dim i As Integer
-    i = OpenFD.ShowDialog()
-
-    If i = Windows.Forms.DialogResult.OK Then
+    If OpenFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
       ' This checkbox is not stored in the file. After a load it is always unchecked, whatever its
       ' state was when the build was saved.
       calc_initialStats.Checked = False
@@ -158,10 +155,7 @@ Partial Public Class Form1
       ' The dialog asks before replacing an existing file. The StreamWriter below truncates
       ' whatever file it opens.
       SaveFD.OverwritePrompt = True
-      Dim i As Integer
-      i = SaveFD.ShowDialog()
-
-      If i = Windows.Forms.DialogResult.OK Then
+      If SaveFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
         Dim filepath As String = SaveFD.FileName
 
         Try
@@ -398,10 +392,6 @@ Partial Public Class Form1
   End Sub
 
   Private Sub DEBUG_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-    Dim bogus1 As String = "Dwarf"
-    Dim bogus2 As String = "Adventurer"
-    Dim bogus3 As Integer = 23456
-
   End Sub
 
 
