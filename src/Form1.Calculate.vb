@@ -96,7 +96,7 @@ Partial Public Class Form1
 
             r_dpspend.Text = resultStr(0)
 
-            int_lvl = CInt(select_lvl.Text)
+            int_lvl = select_lvl.Text
             ' lvlDP is only looked up up to level 51, so higher levels get the level-51
             ' development points.
             If int_lvl > 51 Then
@@ -178,7 +178,7 @@ Partial Public Class Form1
             '                                                      '
 
 
-            armor_total = CInt(Armor_lvl.Text)
+            armor_total = Armor_lvl.Text
             armor_total = armor_total + armor_mod.Text
 
             ' Math.Round rounds halves to even. For example, armor 20 and strength 51 give 15 +
